@@ -32,7 +32,7 @@ Public Class Form2
         ' Wert des term b ist zuzuweisen 
         'Die Siedetemperatur ist zu ermitteln
         '''''''  1. Bereich
-        If p < 756.6 And p > 700 Then
+        If p < 756.6 And p >= 700 Then
             ' Each band maps p linearly onto one stretch of the boiling line, with a(n) in mbar
             ' per °C.
             b = a(1)
@@ -41,33 +41,33 @@ Public Class Form2
 
         '   Wert des term b ist zuzuweisen
         '    2. Bereich
-        If p < 815.4 And p > 756.6 Then
+        If p < 815.4 And p >= 756.6 Then
             b = a(2)
             TS = 92 + (p - 756.6) / b
         End If
 
         '''''''' 3. Bereich
 
-        If p < 877.7 And p > 815.4 Then
+        If p < 877.7 And p >= 815.4 Then
             b = a(3)
             TS = 94 + (p - 815.4) / b
         End If
 
         '''''' 4. Bereich
-        If p < 910.3 And p > 877.7 Then
+        If p < 910.3 And p >= 877.7 Then
             b = a(4)
             TS = 96 + (p - 877.7) / b
         End If
 
         '''' 5. Bereich
-        If p < 978.5 And p > 910.3 Then
+        If p < 978.5 And p >= 910.3 Then
             b = a(5)
             TS = 97 + (p - 910.3) / b
         End If
 
 
         ' 6. Bereich
-        If p < 1050.1 And p > 978.5 Then
+        If p < 1050.1 And p >= 978.5 Then
             b = a(6)
             ' Example: p = 1013.25 gives 99 + 34.75 / 35.75 ≈ 99.97 °C.
             TS = 99 + (p - 978.5) / b
@@ -75,14 +75,14 @@ Public Class Form2
 
 
         '''' 7. Bereich
-        If p < 1126.7 And p > 1050 Then
+        If p < 1126.7 And p >= 1050 Then
             b = a(7)
             ' This band starts at 1050 while band 6 ends at 1050.1; it is checked later, so it
             ' wins in between.
             TS = 101 + (p - 1050) / b
         End If
         '''''' 8. Bereich
-        If p < 1208 And p > 1126.7 Then
+        If p <= 1208 And p >= 1126.7 Then
             b = a(8)
             TS = 103 + (p - 1126.7) / b
         End If
