@@ -89,6 +89,8 @@ Public Class Form2
         ''''' Überprüfe ob der Bereich im program abgearbeitet werden kann
         If p > 1208 Or p < 700 Then
             MsgBox("Sie sind außerhalb des Bereichs der Berechnung")
+            Close()
+            Exit Sub
         End If
 
 
