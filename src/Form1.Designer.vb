@@ -37,28 +37,24 @@ Partial Class Form1
         '
         Me.TextBox1.Location = New System.Drawing.Point(260, 30)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
         Me.TextBox1.TabIndex = 0
         '
         'TextBox2
         '
         Me.TextBox2.Location = New System.Drawing.Point(260, 70)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(100, 20)
         Me.TextBox2.TabIndex = 1
         '
         'TextBox3
         '
         Me.TextBox3.Location = New System.Drawing.Point(260, 110)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(100, 20)
         Me.TextBox3.TabIndex = 2
         '
         'TextBox4
         '
         Me.TextBox4.Location = New System.Drawing.Point(260, 150)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(100, 20)
         Me.TextBox4.TabIndex = 3
         '
         'Button1
@@ -74,7 +70,6 @@ Partial Class Form1
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(30, 33)
         Me.Label1.Name = "Label1"
-        Me.Label1.TabIndex = 5
         Me.Label1.Text = "Luftdruck auf Meereshöhe in mbar:"
         '
         'Label2
@@ -82,7 +77,6 @@ Partial Class Form1
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(30, 73)
         Me.Label2.Name = "Label2"
-        Me.Label2.TabIndex = 6
         Me.Label2.Text = "Höhe über NN in m:"
         '
         'Label3
@@ -90,7 +84,6 @@ Partial Class Form1
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(30, 113)
         Me.Label3.Name = "Label3"
-        Me.Label3.TabIndex = 7
         Me.Label3.Text = "Lufttemperatur in °C:"
         '
         'Label4
@@ -98,7 +91,6 @@ Partial Class Form1
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(30, 153)
         Me.Label4.Name = "Label4"
-        Me.Label4.TabIndex = 8
         Me.Label4.Text = "Barometerdruck in mbar (optional):"
         '
         'Form1
